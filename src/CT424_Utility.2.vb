@@ -1,0 +1,4 @@
+Partial Class CT424_Utility
+    Inherits System.Windows.Forms.Form
+
+End Class
