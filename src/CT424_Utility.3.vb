@@ -21,7 +21,7 @@ Partial Friend Class CT424_Utility
 		
 		txtFanRelayStatus.Text = "Fan Relay Status: -"
 		
-		TripLED_Lit.Visible = False
+		FanLED_Lit.Visible = False
 		
 		txtAlarmRelayStatus.Text = "Alarm Relay Status: -"
 		AlarmLED_Lit.Visible = False
@@ -305,12 +305,18 @@ Partial Friend Class CT424_Utility
 	''' <summary>
 	''' A tick that arrives after a disconnect does nothing, because readInputs is called only while
 	''' DeviceConnected is True.
+	''' A poll that gets no answer is dropped; the next tick tries again.
 	''' </summary>
 	Private Sub Timer1_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles UpdateTimer.Tick
 		'------------------------------------------------------------------------------
 		'Get 500ms's worth of data
 		'------------------------------------------------------------------------------
-		If DeviceConnected Then readInputs()
+		If DeviceConnected Then
+			Try
+				readInputs()
+			Catch ex As Exception
+			End Try
+		End If
 	End Sub
 	
 	''' <summary>
@@ -319,7 +325,7 @@ Partial Friend Class CT424_Utility
 	''' is 26 + 38 + 12 = 76. The setpoint follows two bytes later, at 28 for this trip. HighLow is
 	''' indexed 3 × channel + trip, so 0 to 8.
 	''' </summary>
-	Private Sub chktripACh1_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub chktripACh1_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chktripACh1.CheckedChanged
 		If chktripACh1.Checked Then
 			Ch1TripASettings.Enabled = True
 			
@@ -553,7 +559,7 @@ Partial Friend Class CT424_Utility
 	''' and + 3. Only cells whose output box is ticked are refreshed here. Unticked cells keep
 	''' whatever the trip enable handler last wrote.
 	''' </summary>
-	Private Sub numSetpointTripACh1_ValueChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub numSetpointTripACh1_ValueChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles numSetpointTripACh1.ValueChanged
 		dataArray(28) = LSB(numSetpointTripACh1.Value)
 		dataArray(29) = MSB(numSetpointTripACh1.Value)
 		

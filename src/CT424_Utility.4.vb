@@ -199,7 +199,7 @@ Partial Class CT424_Utility
     ''' <summary>
     ''' The sensor flag has no summary grid cell; only the configuration byte at s+0 changes.
     ''' </summary>
-    Private Sub chkSensorTripACh1_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chkSensorTripACh1_CheckedChanged(sender As Object, e As EventArgs) Handles chkSensorTripACh1.CheckedChanged
         If chkSensorTripACh1.Checked Then
             dataArray(27) = &H1
         Else
@@ -275,7 +275,7 @@ Partial Class CT424_Utility
     ''' Fan output flag at s+6. The summary cell shows the setpoint, the units, a space and this
     ''' trip's direction arrow, or "-" when the output is off.
     ''' </summary>
-    Private Sub chkFanTripACh1_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chkFanTripACh1_CheckedChanged(sender As Object, e As EventArgs) Handles chkFanTripACh1.CheckedChanged
         If chkFanTripACh1.Checked Then
             dataArray(33) = &H1
             ' HighLow is indexed (channel - 1) * 3 + trip, with trips A, B and C as 0, 1 and 2.
@@ -377,7 +377,7 @@ Partial Class CT424_Utility
     ''' Alarm flag at s+8. It comes after the trip relay byte at s+7 even though the two handlers
     ''' appear in the other order, so byte order cannot be taken from handler order.
     ''' </summary>
-    Private Sub chkAlarmTripACh1_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chkAlarmTripACh1_CheckedChanged(sender As Object, e As EventArgs) Handles chkAlarmTripACh1.CheckedChanged
         If chkAlarmTripACh1.Checked Then
             dataArray(35) = &H1
             ' HighLow(0) is only as current as the last trip direction change. If the direction
@@ -473,7 +473,7 @@ Partial Class CT424_Utility
     ''' Trip relay flag at s+7, between the fan and alarm bytes. Its cell is grdCh1TripA, which
     ''' follows the same "-" or setpoint-and-arrow rule.
     ''' </summary>
-    Private Sub chkTripTripACh1_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chkTripTripACh1_CheckedChanged(sender As Object, e As EventArgs) Handles chkTripTripACh1.CheckedChanged
 
         If chkTripTripACh1.Checked Then
             dataArray(34) = &H1
@@ -568,7 +568,7 @@ Partial Class CT424_Utility
     ''' Buzzer flag at s+9. It is the last output flag of the block, directly before the clear
     ''' condition byte at s+10.
     ''' </summary>
-    Private Sub chkBuzzerTripACh1_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chkBuzzerTripACh1_CheckedChanged(sender As Object, e As EventArgs) Handles chkBuzzerTripACh1.CheckedChanged
         If chkBuzzerTripACh1.Checked Then
             dataArray(36) = &H1
             grdCh1BuzzerA.Text = numSetpointTripACh1.Value.ToString + units + " " + HighLow(0)
@@ -662,7 +662,7 @@ Partial Class CT424_Utility
     ''' Direction byte at s+5 for Ch1 trip A. Index 1 stores 1 and shows ↓. Every other index,
     ''' including -1 when nothing is selected, stores 0 and shows ↑.
     ''' </summary>
-    Private Sub cboTripConditionTripACh1_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cboTripConditionTripACh1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboTripConditionTripACh1.SelectedIndexChanged
         If cboTripConditionTripACh1.SelectedIndex = 1 Then
             dataArray(32) = &H1
             ' Each arrow must stay the one character used by the four output handlers, since they

@@ -1247,8 +1247,13 @@ Partial Class CT424_Utility
     '             Repeat until counters hit stopping condition, if any, specified by user
     '=============================================================================================================
     Private Sub DataLogTimer_Tick(sender As Object, e As System.EventArgs) Handles DataLogTimer.Tick
-        ' Inputs are read before writing, so each CSV row holds the reading taken on this tick.
-        readInputs()
+        ' Inputs are read before writing, so each CSV row holds the reading taken on this tick. A tick
+        ' whose reading gets no answer writes no row.
+        Try
+            readInputs()
+        Catch ex As Exception
+            Exit Sub
+        End Try
 
         WriteDatatoCSV()
     End Sub
