@@ -14,10 +14,12 @@ Public NotInheritable Class Device
 
     Public Sub New(Optional ByVal modbusID As Integer = 1, Optional ByVal readings As String = "cjc=23|ch1=25|ch2=-10|ch3=150|output=1600|fan=on")
         SetReadings(readings)
-        Dim exe As String = Path.Combine(Path.GetDirectoryName(GetType(Device).Assembly.Location), "CT424Device.exe")
+        Dim exe As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "CT424Device.exe")
         process = Process.Start(New ProcessStartInfo("mono", """" & exe & """ """ & ReadingsFile & """ " & modbusID) With {
-            .UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True})
-        Port = process.StandardOutput.ReadLine().Split(" "c)(3).TrimEnd(","c)
+            .UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True, .RedirectStandardError = True})
+        Dim first As String = process.StandardOutput.ReadLine()
+        If first Is Nothing Then Throw New Exception(process.StandardError.ReadToEnd())
+        Port = first.Split(" "c)(3).TrimEnd(","c)
     End Sub
 
     Public Sub SetReadings(ByVal readings As String)
