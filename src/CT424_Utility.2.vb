@@ -58,10 +58,12 @@ Partial Class CT424_Utility
     '=============================================================================================================
     'Name:       ModbusExchange
     'Description: Sends one Modbus RTU request, CRC appended, to the CT424 and returns its reply of replyLength
-    '             bytes. The port is opened for the exchange and closed after it. No answer within the port's
-    '             ReadTimeout, an exception reply or a wrong reply throws.
+    '             bytes. The port is opened for the exchange and closed after it. Without a connection no port
+    '             is opened; that, no answer within the port's ReadTimeout, an exception reply or a wrong reply
+    '             throws.
     '=============================================================================================================
     Private Function ModbusExchange(ByVal request As Byte(), ByVal replyLength As Integer) As Byte()
+        If Not DeviceConnected Then Throw New InvalidOperationException("Please Connect to a CT424")
         Dim frame(request.Length + 1) As Byte
         request.CopyTo(frame, 0)
         Dim crc As Integer = CRC16(request, request.Length)

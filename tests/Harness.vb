@@ -69,19 +69,17 @@ Friend Module Harness
         Dim messages As New List(Of String)
         Dim timer As New Timer() With {.Interval = 50}
         AddHandler timer.Tick, Sub()
-                                   For Each open As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                       If open.GetType().Name = "MessageBoxForm" Then
-                                           messages.Add(CStr(open.GetType().GetField("msgbox_text", Hidden).GetValue(open)))
-                                           open.Close()
+                                   For Each box As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                       If box.GetType().Name = "MessageBoxForm" Then
+                                           messages.Add(CStr(box.GetType().GetField("msgbox_text", Hidden).GetValue(box)))
+                                           box.Close()
                                        End If
                                    Next
-                                   If dialog IsNot Nothing AndAlso CType(GetType(CommonDialog).GetField("form", Hidden).GetValue(dialog), Form).Visible Then
-                                       If fileName Is Nothing Then
-                                           GetType(FileDialog).GetMethod("OnClickCancelButton", Hidden).Invoke(dialog, {Nothing, EventArgs.Empty})
-                                       Else
-                                           CType(GetType(FileDialog).GetField("fileNameComboBox", Hidden).GetValue(dialog), ComboBox).Text = fileName
-                                           GetType(FileDialog).GetMethod("OnClickOpenSaveButton", Hidden).Invoke(dialog, {Nothing, EventArgs.Empty})
-                                       End If
+                                   Dim open As Form = If(dialog Is Nothing, Nothing, CType(GetType(CommonDialog).GetField("form", Hidden).GetValue(dialog), Form))
+                                   If open IsNot Nothing AndAlso open.Visible Then
+                                       GetType(FileDialog).GetField("fileNames", Hidden).SetValue(dialog, {fileName})
+                                       GetType(FileDialog).GetField("disable_form_closed_event", Hidden).SetValue(dialog, True)
+                                       open.DialogResult = If(fileName Is Nothing, DialogResult.Cancel, DialogResult.OK)
                                    End If
                                End Sub
         timer.Start()
