@@ -10,6 +10,7 @@ dotnet build "$here/src/CT424.vbproj" -nologo -v q
 dotnet build "$here/stubs/CT424Device/CT424Device.vbproj" -nologo -v q
 export MONO_REGISTRY_PATH=${MONO_REGISTRY_PATH:-$HOME/.ct424-registry}
 export MONO_IOMAP=all
+mkdir -p "$HOME/Desktop" # where Mono's file dialogs open
 export LD_PRELOAD="$here/stubs/modemlines/bin/libmodemlines.so"
 # The stand-in runs until its standard input, this script's pipe to it, closes.
 coproc DEVICE { exec mono "$here/stubs/CT424Device/bin/Debug/net48/CT424Device.exe" "$readings" ${2:+"$2"}; }
