@@ -53,6 +53,12 @@ Public Class ConfigurationTests
             Assert.Equal(-40D, form.numSetpointTripACh1.Value)
             Assert.Equal("200°F ↑", form.grdCh3AlarmB.Text)
             Assert.Equal("-", form.grdCh3FanB.Text)
+
+            form.btnConnect.PerformClick() 'Disconnect, Detect and Connect again
+            form.btnConnect.PerformClick()
+            Assert.Empty(Answering(Sub() form.btnConnect.PerformClick()))
+            Assert.Equal(written, ConfigurationBytes(form))
+            Assert.True(form.chktripBCh3.Checked)
         End Using
     End Sub
 

@@ -23,6 +23,14 @@ Public Class DeviceLinkTests
     End Sub
 
     <Fact>
+    Public Sub ConnectWithNoCT424AttachedEndsInTheHandlersMessage()
+        Using form As CT424.CT424_Utility = ShowUtility()
+            Assert.StartsWith("Error Communicating with CT424", Answering(Sub() form.btnConnect.PerformClick()).Single())
+            Assert.False(form.pnlInputSettings.Enabled)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ConnectReadsTheConfigurationUnlocksThePanelsAndPolls()
         Using device As New Device(), form As CT424.CT424_Utility = ConnectedUtility()
             Assert.True(form.pnlInputSettings.Enabled)

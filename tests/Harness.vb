@@ -1,6 +1,5 @@
 'Test helpers: the CT424 stand-in as a test's own device, the main form as the program creates and shows
 'it, and the modal dialogs (message boxes, file dialogs) that its handlers open, answered as a user would.
-Imports System.Diagnostics
 Imports System.Reflection
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
