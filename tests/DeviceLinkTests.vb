@@ -70,7 +70,7 @@ Public Class DeviceLinkTests
     <Fact>
     Public Sub DisconnectPutsTheFormBackInItsNoDeviceState()
         Using device As New Device(), form As CT424.CT424_Utility = ConnectedUtility()
-            Wait(1500)
+            WaitFor(Function() form.FanLED_Lit.Visible)
             Assert.True(form.FanLED_Lit.Visible)
             form.btnConnect.PerformClick()
             Assert.Equal("Detect", form.btnConnect.Text)

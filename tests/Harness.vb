@@ -61,6 +61,14 @@ Friend Module Harness
         End While
     End Sub
 
+    'Pumps the form's events until condition holds, for at most the given time
+    Public Sub WaitFor(ByVal condition As Func(Of Boolean), Optional ByVal milliseconds As Integer = 10000)
+        Dim until As DateTime = DateTime.Now.AddMilliseconds(milliseconds)
+        While Not condition() AndAlso DateTime.Now < until
+            Wait(20)
+        End While
+    End Sub
+
     'Runs action and closes each message box it opens, returning their texts. Where dialog opens, it is
     'answered with fileName (OK), or cancelled where fileName is Nothing.
     Public Function Answering(ByVal action As Action, Optional ByVal dialog As FileDialog = Nothing, Optional ByVal fileName As String = Nothing) As List(Of String)

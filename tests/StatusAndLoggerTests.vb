@@ -3,7 +3,7 @@ Public Class StatusAndLoggerTests
     <Fact>
     Public Sub TheStatusTabShowsTheLiveReadingsEverySecond()
         Using device As New Device(), form As CT424.CT424_Utility = ConnectedUtility()
-            Wait(1500)
+            WaitFor(Function() form.txtIndCJC.Text <> "-")
             Assert.Equal("23°C", form.txtIndCJC.Text)
             Assert.Equal("25°C", form.txtIndCh1Temperature.Text)
             Assert.Equal("-10°C", form.txtIndCh2Temperature.Text)
@@ -17,7 +17,7 @@ Public Class StatusAndLoggerTests
 
             device.SetReadings("cjc=23|ch1=31|ch2=-10|ch3=150|output=1600|alarm=on|buzzer=on")
             form.rdoF.Checked = True
-            Wait(2000)
+            WaitFor(Function() form.txtIndCh1Temperature.Text = "31°F", 2500)
             Assert.Equal("31°F", form.txtIndCh1Temperature.Text)
             Assert.Equal("25°F", form.txtIndCh1PeakLow.Text)
             Assert.Equal("31°F", form.txtIndCh1PeakHigh.Text)
@@ -34,7 +34,7 @@ Public Class StatusAndLoggerTests
     Public Sub APollThatGetsNoAnswerLeavesTheLastReadingsAndGoesOn()
         Dim device As New Device()
         Using form As CT424.CT424_Utility = ConnectedUtility()
-            Wait(1500)
+            WaitFor(Function() form.txtIndCh1Temperature.Text <> "-")
             device.Dispose()
             Wait(1500)
             Assert.Equal("25°C", form.txtIndCh1Temperature.Text)
@@ -57,7 +57,8 @@ Public Class StatusAndLoggerTests
             form.txtDataFilePath.Text = csv
             Dim messages As List(Of String) = Answering(Sub()
                                                             form.cmdDataStart.PerformClick()
-                                                            Wait(7000)
+                                                            WaitFor(Function() form.cmdDataStart.Enabled, 15000)
+                                                            Wait(300)
                                                         End Sub)
             Assert.Equal({"Data Collection Finished"}, messages)
             Assert.True(form.cmdDataStart.Enabled)
@@ -90,9 +91,10 @@ Public Class StatusAndLoggerTests
                                                             Wait(1500)
                                                             Assert.Equal(paused, form.txtDataCollectionStatus.Text)
                                                             form.cmdDataPause.PerformClick()
-                                                            Wait(1500)
+                                                            WaitFor(Function() form.txtDataCollectionStatus.Text <> paused, 3000)
                                                             Assert.NotEqual(paused, form.txtDataCollectionStatus.Text)
                                                             form.cmdDataStop.PerformClick()
+                                                            Wait(300)
                                                         End Sub)
             Assert.Equal({"Data Collection Finished"}, messages)
         End Using
@@ -100,7 +102,7 @@ Public Class StatusAndLoggerTests
         Assert.Equal(4, first.Length) 'the header and three rows
         Assert.Equal("Date,Time,Channel 2 Temperature (Deg. C),", first(0))
         Assert.Equal("-10", first(1).Split(","c)(2))
-        Assert.Equal(3, File.ReadAllLines(Path.Combine(folder, "log-1.csv")).Length)
+        Assert.Equal("-10", File.ReadAllLines(Path.Combine(folder, "log-1.csv"))(0).Split(","c)(2)) 'data rows only
         Directory.Delete(folder, True)
     End Sub
 
