@@ -384,32 +384,33 @@ Partial Class CT424_Utility
             numSetpointTripCCh3.Minimum = -50
 
             'Convert back and forth to neutralize round-off error
-            numSetpointTripACh1.Value = numSetpointTripACh1.Value - 1
-            numSetpointTripBCh1.Value = numSetpointTripBCh1.Value - 1
-            numSetpointTripCCh1.Value = numSetpointTripCCh1.Value - 1
+            numSetpointTripACh1.Value = If(numSetpointTripACh1.Value > numSetpointTripACh1.Minimum, numSetpointTripACh1.Value - 1, numSetpointTripACh1.Maximum)
+            numSetpointTripBCh1.Value = If(numSetpointTripBCh1.Value > numSetpointTripBCh1.Minimum, numSetpointTripBCh1.Value - 1, numSetpointTripBCh1.Maximum)
+            numSetpointTripCCh1.Value = If(numSetpointTripCCh1.Value > numSetpointTripCCh1.Minimum, numSetpointTripCCh1.Value - 1, numSetpointTripCCh1.Maximum)
 
-            numSetpointTripACh2.Value = numSetpointTripACh2.Value - 1
-            numSetpointTripBCh2.Value = numSetpointTripBCh2.Value - 1
-            numSetpointTripCCh2.Value = numSetpointTripCCh2.Value - 1
+            numSetpointTripACh2.Value = If(numSetpointTripACh2.Value > numSetpointTripACh2.Minimum, numSetpointTripACh2.Value - 1, numSetpointTripACh2.Maximum)
+            numSetpointTripBCh2.Value = If(numSetpointTripBCh2.Value > numSetpointTripBCh2.Minimum, numSetpointTripBCh2.Value - 1, numSetpointTripBCh2.Maximum)
+            numSetpointTripCCh2.Value = If(numSetpointTripCCh2.Value > numSetpointTripCCh2.Minimum, numSetpointTripCCh2.Value - 1, numSetpointTripCCh2.Maximum)
 
-            numSetpointTripACh3.Value = numSetpointTripACh3.Value - 1
-            numSetpointTripBCh3.Value = numSetpointTripBCh3.Value - 1
-            numSetpointTripCCh3.Value = numSetpointTripCCh3.Value - 1
+            numSetpointTripACh3.Value = If(numSetpointTripACh3.Value > numSetpointTripACh3.Minimum, numSetpointTripACh3.Value - 1, numSetpointTripACh3.Maximum)
+            numSetpointTripBCh3.Value = If(numSetpointTripBCh3.Value > numSetpointTripBCh3.Minimum, numSetpointTripBCh3.Value - 1, numSetpointTripBCh3.Maximum)
+            numSetpointTripCCh3.Value = If(numSetpointTripCCh3.Value > numSetpointTripCCh3.Minimum, numSetpointTripCCh3.Value - 1, numSetpointTripCCh3.Maximum)
 
             ' The -1 pass and this +1 pass leave each setpoint where it started, but a
             ' NumericUpDown raises ValueChanged only when Value really changes, so the two steps
-            ' make every setpoint raise its change event after the unit switch.
-            numSetpointTripACh1.Value = numSetpointTripACh1.Value + 1
-            numSetpointTripBCh1.Value = numSetpointTripBCh1.Value + 1
-            numSetpointTripCCh1.Value = numSetpointTripCCh1.Value + 1
+            ' make every setpoint raise its change event after the unit switch. A setpoint held at
+            ' its Minimum (as one of -50 °F or below is) goes to its Maximum and back instead.
+            numSetpointTripACh1.Value = If(numSetpointTripACh1.Value < numSetpointTripACh1.Maximum, numSetpointTripACh1.Value + 1, numSetpointTripACh1.Minimum)
+            numSetpointTripBCh1.Value = If(numSetpointTripBCh1.Value < numSetpointTripBCh1.Maximum, numSetpointTripBCh1.Value + 1, numSetpointTripBCh1.Minimum)
+            numSetpointTripCCh1.Value = If(numSetpointTripCCh1.Value < numSetpointTripCCh1.Maximum, numSetpointTripCCh1.Value + 1, numSetpointTripCCh1.Minimum)
 
-            numSetpointTripACh2.Value = numSetpointTripACh2.Value + 1
-            numSetpointTripBCh2.Value = numSetpointTripBCh2.Value + 1
-            numSetpointTripCCh2.Value = numSetpointTripCCh2.Value + 1
+            numSetpointTripACh2.Value = If(numSetpointTripACh2.Value < numSetpointTripACh2.Maximum, numSetpointTripACh2.Value + 1, numSetpointTripACh2.Minimum)
+            numSetpointTripBCh2.Value = If(numSetpointTripBCh2.Value < numSetpointTripBCh2.Maximum, numSetpointTripBCh2.Value + 1, numSetpointTripBCh2.Minimum)
+            numSetpointTripCCh2.Value = If(numSetpointTripCCh2.Value < numSetpointTripCCh2.Maximum, numSetpointTripCCh2.Value + 1, numSetpointTripCCh2.Minimum)
 
-            numSetpointTripACh3.Value = numSetpointTripACh3.Value + 1
-            numSetpointTripBCh3.Value = numSetpointTripBCh3.Value + 1
-            numSetpointTripCCh3.Value = numSetpointTripCCh3.Value + 1
+            numSetpointTripACh3.Value = If(numSetpointTripACh3.Value < numSetpointTripACh3.Maximum, numSetpointTripACh3.Value + 1, numSetpointTripACh3.Minimum)
+            numSetpointTripBCh3.Value = If(numSetpointTripBCh3.Value < numSetpointTripBCh3.Maximum, numSetpointTripBCh3.Value + 1, numSetpointTripBCh3.Minimum)
+            numSetpointTripCCh3.Value = If(numSetpointTripCCh3.Value < numSetpointTripCCh3.Maximum, numSetpointTripCCh3.Value + 1, numSetpointTripCCh3.Minimum)
 
 
         End If
@@ -1024,7 +1025,7 @@ Partial Class CT424_Utility
         'verify that a CT424 is detected on open COM Port before attempting to upload configuration data
         If DeviceConnected = True Then
 
-            OpenFileDialog1.ShowDialog() 'prompt user to enter file name and location
+            If OpenFileDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub 'prompt user to enter file name and location
 
             pathname = OpenFileDialog1.FileName
 

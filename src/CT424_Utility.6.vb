@@ -169,9 +169,10 @@ Partial Friend Class CT424_Utility
         ' StreamWriter with a path creates the file or overwrites an existing one. If opening or
         ' readInputs throws, the message is shown and nothing below runs. The controls then stay
         ' enabled and CSVFile keeps its previous value.
+        Dim NewCSVFile As StreamWriter = Nothing
         Try
             ' Attempt to create the data file
-            Dim NewCSVFile As New StreamWriter(txtDataFilePath.Text)
+            NewCSVFile = New StreamWriter(txtDataFilePath.Text)
             ' If succesful read the current status of the CT424
             readInputs()
             CSVFile = NewCSVFile
@@ -261,6 +262,8 @@ Partial Friend Class CT424_Utility
             CSVFile.WriteLine(TempString)
             ' Catch errors if the file cannot be created/opened (e.g. the file is open in Excel). Display Message and do not start data collcetion
         Catch ex As Exception
+            ' A file opened before readInputs failed is closed again, so it is not left locked.
+            If NewCSVFile IsNot Nothing AndAlso NewCSVFile IsNot CSVFile Then NewCSVFile.Close()
             MsgBox("Error creating or opening file. Please make sure it is not in use by another program.", MsgBoxStyle.Critical)
             Return 0
         End Try

@@ -20,6 +20,10 @@ Public Class ConfigurationTests
             Assert.Equal({15, 39}, bytes.Skip(6).Take(2).ToArray())
             Assert.Equal(4, bytes(17))
             Assert.Equal(251, bytes(25))
+            form.numSetpointTripACh1.Value = -58 'the Fahrenheit minimum lies below the Celsius one
+            form.rdoC.Checked = True
+            Assert.StartsWith("-50°C", form.grdCh1TripA.Text)
+            Assert.Equal({206, 255}, ConfigurationBytes(form).Skip(28).Take(2).ToArray())
         End Using
     End Sub
 
@@ -92,7 +96,10 @@ Public Class ConfigurationTests
             Assert.Equal(-7D, form.numCh3Offset.Value)
             Assert.True(form.chktripCCh2.Checked)
 
-            form.numCh3Offset.Value = 3 'the device holds the upload: a read brings it back again
+            form.numCh3Offset.Value = 3 'cancelling the dialog uploads nothing, not even the file chosen before
+            Assert.Empty(Answering(Sub() form.UploadSavedConfigurationToCT424ToolStripMenuItem.PerformClick(), form.OpenFileDialog1))
+            Assert.Equal(3D, form.numCh3Offset.Value)
+            'the device holds the upload: a read brings it back again
             Assert.Empty(Answering(Sub() form.ReadConfigurationFromCT424ToolStripMenuItem.PerformClick()))
             Assert.Equal(saved, ConfigurationBytes(form))
 

@@ -84,7 +84,7 @@ Friend Module Harness
                                    Next
                                    Dim open As Form = If(dialog Is Nothing, Nothing, CType(GetType(CommonDialog).GetField("form", Hidden).GetValue(dialog), Form))
                                    If open IsNot Nothing AndAlso open.Visible Then
-                                       GetType(FileDialog).GetField("fileNames", Hidden).SetValue(dialog, {fileName})
+                                       If fileName IsNot Nothing Then GetType(FileDialog).GetField("fileNames", Hidden).SetValue(dialog, {fileName})
                                        GetType(FileDialog).GetField("disable_form_closed_event", Hidden).SetValue(dialog, True)
                                        open.DialogResult = If(fileName Is Nothing, DialogResult.Cancel, DialogResult.OK)
                                    End If
