@@ -7,8 +7,8 @@
 'HKLM\SYSTEM\CurrentControlSet\Enum\USB\VID_04D8&PID_00DF\<instance>\Device Parameters, value PortName
 '(under Mono MONO_REGISTRY_PATH names the registry's folder). Both are removed when it stops.
 '
-'Modbus RTU map, kept by both ends (the utility's CT424_Utility.2.vb): 19200 8N1, CRC-16, address 1 unless
-'given.
+'Modbus RTU map, kept by both ends (the utility's CT424_Utility.DeviceLink.vb): 19200 8N1, CRC-16,
+'address 1 unless given.
 '  Holding registers 0-68, function 3 read and function 16 write: the 138 configuration bytes in the
 '    utility's dataArray order, two to a register, the lower index as the high byte.
 '  Input registers 0-11, function 4 read, signed 16-bit: 0 CJC, 1-3 channels 1-3, 4 the 4-20 mA output
