@@ -307,7 +307,7 @@ Partial Friend Class CT424_Utility
 	''' DeviceConnected is True.
 	''' A poll that gets no answer is dropped; the next tick tries again.
 	''' </summary>
-	Private Sub Timer1_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles UpdateTimer.Tick
+	Private Sub UpdateTimer_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles UpdateTimer.Tick
 		'------------------------------------------------------------------------------
 		'Get 500ms's worth of data
 		'------------------------------------------------------------------------------
